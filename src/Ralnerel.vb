@@ -35,6 +35,13 @@ Public Class Ralnerel
         ' language page.
         If CurrentPage = 2 Then
             CurrentPage = 1
+            If LanStat = "enUS" Then
+                Message1.Image = My.Resources.Mes2
+            ElseIf LanStat = "zhTW" Then
+                Message1.Image = My.Resources.Mes2_zhtw
+            ElseIf LanStat = "zhCN" Then
+                Message1.Image = My.Resources.Mes2_zhcn
+            End If
 
             Product1.Show()
             Product2.Show()
@@ -215,13 +222,17 @@ Public Class Ralnerel
     ''' With Prod still Nothing nothing opens, but Prod is always set before Fun4 is shown.
     ''' </summary>
     Private Sub Fun4_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Fun4.Click
-        If Prod = 1 Then
-            ' Opening a PDF relies on a file association. Fun5 offers a reader installer for
-            ' systems without one.
-            System.Diagnostics.Process.Start(".\Manual\Manual_NR25UA.pdf")
-        ElseIf Prod = 2 Then
-            System.Diagnostics.Process.Start(".\Manual\Manual_JR24UA.pdf")
-        End If
+        Try
+            If Prod = 1 Then
+                ' Opening a PDF relies on a file association. Fun5 offers a reader installer for
+                ' systems without one; there, Process.Start throws and the message is shown instead.
+                System.Diagnostics.Process.Start(".\Manual\Manual_NR25UA.pdf")
+            ElseIf Prod = 2 Then
+                System.Diagnostics.Process.Start(".\Manual\Manual_JR24UA.pdf")
+            End If
+        Catch ex As System.ComponentModel.Win32Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
+        End Try
     End Sub
 
     Private Sub Fun4_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Fun4.MouseEnter

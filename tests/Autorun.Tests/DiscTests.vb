@@ -40,4 +40,30 @@ Public Class DiscTests
         Loop
         Assert.Equal(started, File.ReadAllText(Log).Trim())
     End Sub
+
+    <Fact>
+    Public Sub ManualWithNoPdfReaderIsReportedInsteadOfCrashing()
+        Dim disc = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName(), "Manual")).Parent.FullName
+        File.WriteAllText(Path.Combine(disc, "Manual", "Manual_NR25UA.pdf"), "%PDF-1.4")
+        Environment.CurrentDirectory = disc
+        Dim reported = False
+        Dim onIdle As EventHandler =
+            Sub()
+                For Each shown In Application.OpenForms.OfType(Of Form)().Where(Function(form) Not TypeOf form Is Ralnerel).ToArray()
+                    reported = True
+                    shown.Close()
+                Next
+            End Sub
+        AddHandler Application.Idle, onIdle
+        Try
+            MenuTests.Raise(Menu, "Language1", "Click")
+            MenuTests.Raise(Menu, "Product1", "Click")
+            MenuTests.Raise(Menu, "Fun4", "Click")
+        Finally
+            RemoveHandler Application.Idle, onIdle
+            Directory.Delete(disc, True)
+        End Try
+
+        Assert.True(reported)
+    End Sub
 End Class
