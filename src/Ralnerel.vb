@@ -65,7 +65,7 @@ Public Class Ralnerel
     ''' All three language clicks do the same work. Only LanStat and the Message1 image differ,
     ''' because the product images are the same in every language.
     ''' </summary>
-    Private Sub Language2_Click1(ByVal sender As Object, ByVal e As System.EventArgs) Handles Language2.Click
+    Private Sub Language2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Language2.Click
         LanStat = "zhTW"
         CurrentPage = 1
         Message1.Image = My.Resources.Mes2_zhtw
@@ -80,15 +80,15 @@ Public Class Ralnerel
         BackButton.Show()
     End Sub
 
-    Private Sub Language2_MouseEnter1(ByVal sender As Object, ByVal e As System.EventArgs) Handles Language2.MouseEnter
+    Private Sub Language2_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Language2.MouseEnter
         Language2.Image = My.Resources.Trad_Chinese_hover
     End Sub
 
-    Private Sub Language2_MouseLeave1(ByVal sender As Object, ByVal e As System.EventArgs) Handles Language2.MouseLeave
+    Private Sub Language2_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Language2.MouseLeave
         Language2.Image = My.Resources.Trad_Chinese
     End Sub
 
-    Private Sub Language1_Click1(ByVal sender As Object, ByVal e As System.EventArgs) Handles Language1.Click
+    Private Sub Language1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Language1.Click
         LanStat = "enUS"
         CurrentPage = 1
         Message1.Image = My.Resources.Mes2
@@ -103,11 +103,11 @@ Public Class Ralnerel
         BackButton.Show()
     End Sub
 
-    Private Sub Language1_MouseEnter1(ByVal sender As Object, ByVal e As System.EventArgs) Handles Language1.MouseEnter
+    Private Sub Language1_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Language1.MouseEnter
         Language1.Image = My.Resources.English_hover
     End Sub
 
-    Private Sub Language1_MouseLeave1(ByVal sender As Object, ByVal e As System.EventArgs) Handles Language1.MouseLeave
+    Private Sub Language1_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Language1.MouseLeave
         Language1.Image = My.Resources.English
     End Sub
 
@@ -126,11 +126,11 @@ Public Class Ralnerel
         BackButton.Show()
     End Sub
 
-    Private Sub Language3_MouseEnter1(ByVal sender As Object, ByVal e As System.EventArgs) Handles Language3.MouseEnter
+    Private Sub Language3_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Language3.MouseEnter
         Language3.Image = My.Resources.Simp_Chinese_hover
     End Sub
 
-    Private Sub Language3_MouseLeave1(ByVal sender As Object, ByVal e As System.EventArgs) Handles Language3.MouseLeave
+    Private Sub Language3_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Language3.MouseLeave
         Language3.Image = My.Resources.Simp_Chinese
     End Sub
 
@@ -138,7 +138,7 @@ Public Class Ralnerel
     ''' A relative path resolves against the process working directory, not the executable's folder.
     ''' A missing file makes Process.Start throw Win32Exception, which is not caught here.
     ''' </summary>
-    Private Sub Fun1_Click1(ByVal sender As Object, ByVal e As System.EventArgs) Handles Fun1.Click
+    Private Sub Fun1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Fun1.Click
         System.Diagnostics.Process.Start(".\Windows\IS_AP_STA_RT2870_D-1.4.1.0_VA-2.3.1.0_RU-2.2.2.0_VA-2.2.7.0_AU_2.1.2.0_VA-2.1.2.0_031309_1.0.8.0_Free.exe")
     End Sub
 
@@ -147,7 +147,7 @@ Public Class Ralnerel
     ''' That cannot happen once the Fun buttons are visible, because they are shown only after a
     ''' language is picked.
     ''' </summary>
-    Private Sub Fun1_MouseEnter1(ByVal sender As Object, ByVal e As System.EventArgs) Handles Fun1.MouseEnter
+    Private Sub Fun1_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Fun1.MouseEnter
         If LanStat = "enUS" Then
             Fun1.Image = My.Resources.Func1_hover
         ElseIf LanStat = "zhTW" Then
@@ -157,7 +157,7 @@ Public Class Ralnerel
         End If
     End Sub
 
-    Private Sub Fun1_MouseLeave1(ByVal sender As Object, ByVal e As System.EventArgs) Handles Fun1.MouseLeave
+    Private Sub Fun1_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Fun1.MouseLeave
         If LanStat = "enUS" Then
             Fun1.Image = My.Resources.Func1
         ElseIf LanStat = "zhTW" Then
@@ -173,7 +173,7 @@ Public Class Ralnerel
         System.Diagnostics.Process.Start(".\Mac")
     End Sub
 
-    Private Sub Fun2_MouseEnter1(ByVal sender As Object, ByVal e As System.EventArgs) Handles Fun2.MouseEnter
+    Private Sub Fun2_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Fun2.MouseEnter
         If LanStat = "enUS" Then
             Fun2.Image = My.Resources.Func2_hover
         ElseIf LanStat = "zhTW" Then
@@ -183,7 +183,7 @@ Public Class Ralnerel
         End If
     End Sub
 
-    Private Sub Fun2_MouseLeave1(ByVal sender As Object, ByVal e As System.EventArgs) Handles Fun2.MouseLeave
+    Private Sub Fun2_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Fun2.MouseLeave
         If LanStat = "enUS" Then
             Fun2.Image = My.Resources.Func2
         ElseIf LanStat = "zhTW" Then
@@ -197,7 +197,7 @@ Public Class Ralnerel
         System.Diagnostics.Process.Start(".\Linux")
     End Sub
 
-    Private Sub Fun3_MouseEnter1(ByVal sender As Object, ByVal e As System.EventArgs) Handles Fun3.MouseEnter
+    Private Sub Fun3_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Fun3.MouseEnter
         If LanStat = "enUS" Then
             Fun3.Image = My.Resources.Func3_hover
         ElseIf LanStat = "zhTW" Then
@@ -207,7 +207,7 @@ Public Class Ralnerel
         End If
     End Sub
 
-    Private Sub Fun3_MouseLeave1(ByVal sender As Object, ByVal e As System.EventArgs) Handles Fun3.MouseLeave
+    Private Sub Fun3_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Fun3.MouseLeave
         If LanStat = "enUS" Then
             Fun3.Image = My.Resources.Func3
         ElseIf LanStat = "zhTW" Then
