@@ -1,5 +1,5 @@
 ''' <summary>
-''' Jobs 6 to 10: each function button starts its stand-in in stubs/disc, run as the disc's root.
+''' Each function button starts its stand-in in stubs/disc, run as the disc's root.
 ''' </summary>
 Public Class DiscTests
     Implements IDisposable

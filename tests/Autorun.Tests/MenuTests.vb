@@ -1,7 +1,7 @@
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
-''' Jobs 1 to 5: the start, the language and product pages, Back and hover, driven through the
+''' The start, the language and product pages, Back and hover, driven through the
 ''' picture boxes' own events so that the form's Handles clauses run.
 ''' </summary>
 Public Class MenuTests
